@@ -1,5 +1,4 @@
 Imports System
-Imports System.Math
 ''' <summary>
 ''' One controller with eight channels plus humidity. Every text field starts as a placeholder
 ''' caption, so a field that was never filled in still shows its label rather than an empty string.
